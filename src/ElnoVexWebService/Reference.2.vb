@@ -68,6 +68,10 @@ Namespace ElnoVexWebService
         End Function
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub UpdateQUALERAAuctionCatalogDescOptionCompletedEventHandler(ByVal sender As Object, ByVal e As UpdateQUALERAAuctionCatalogDescOptionCompletedEventArgs)
+    
     ''' <summary>
     ''' Holds the outcome of UpdateQUALERAAuctionCatalogDescOption: slot 0 is the Boolean return and
     ''' slot 1 is the error text. Every getter first calls RaiseExceptionIfNecessary. That throws
@@ -117,6 +121,10 @@ Namespace ElnoVexWebService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub GetAuctionURLCompletedEventHandler(ByVal sender As Object, ByVal e As GetAuctionURLCompletedEventArgs)
+    
     ''' <summary>
     ''' GetAuctionURL answers in three slots: 0 the success flag, 1 szReturningURL, 2 the error
     ''' text. Adding or reordering a ByRef parameter on the service shifts every index after it.
@@ -158,6 +166,10 @@ Namespace ElnoVexWebService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub DeleteNavBarPagesCompletedEventHandler(ByVal sender As Object, ByVal e As DeleteNavBarPagesCompletedEventArgs)
+    
     ''' <summary>
     ''' Same two-slot layout as the other update results: flag at 0, error text at 1.
     ''' </summary>
@@ -189,6 +201,10 @@ Namespace ElnoVexWebService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub RecordNavBarPageCompletedEventHandler(ByVal sender As Object, ByVal e As RecordNavBarPageCompletedEventArgs)
+    
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
     <System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Diagnostics.DebuggerStepThroughAttribute()>  _
@@ -216,6 +232,10 @@ Namespace ElnoVexWebService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub ValidateQUALERAAffiliateIDAndPasswordCompletedEventHandler(ByVal sender As Object, ByVal e As ValidateQUALERAAffiliateIDAndPasswordCompletedEventArgs)
     
     ''' <summary>
     ''' Result is the service's answer for the ID and password check. A failed transport throws
@@ -248,6 +268,10 @@ Namespace ElnoVexWebService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub GetAuctionTimestampCompletedEventHandler(ByVal sender As Object, ByVal e As GetAuctionTimestampCompletedEventArgs)
     
     ''' <summary>
     ''' Three slots, with the timestamp in the middle at index 1.
@@ -289,6 +313,10 @@ Namespace ElnoVexWebService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub AddNewAuctionCompletedEventHandler(ByVal sender As Object, ByVal e As AddNewAuctionCompletedEventArgs)
+    
     ''' <summary>
     ''' Two slots only. The call returns no new auction number here, just the flag and the error
     ''' text.
@@ -321,6 +349,10 @@ Namespace ElnoVexWebService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub EditExistingAuctionCompletedEventHandler(ByVal sender As Object, ByVal e As EditExistingAuctionCompletedEventArgs)
+    
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
     <System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Diagnostics.DebuggerStepThroughAttribute()>  _
@@ -348,6 +380,10 @@ Namespace ElnoVexWebService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub AddEditAuctionLotActualRecordCompletedEventHandler(ByVal sender As Object, ByVal e As AddEditAuctionLotActualRecordCompletedEventArgs)
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
     <System.ComponentModel.DesignerCategoryAttribute("code"),  _
@@ -377,6 +413,10 @@ Namespace ElnoVexWebService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub AddItemImageCompletedEventHandler(ByVal sender As Object, ByVal e As AddItemImageCompletedEventArgs)
+    
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
     <System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Diagnostics.DebuggerStepThroughAttribute()>  _
@@ -404,6 +444,10 @@ Namespace ElnoVexWebService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub UpdateAffiliateInformationCompletedEventHandler(ByVal sender As Object, ByVal e As UpdateAffiliateInformationCompletedEventArgs)
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
     <System.ComponentModel.DesignerCategoryAttribute("code"),  _
@@ -433,6 +477,10 @@ Namespace ElnoVexWebService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub UpdateAffiliateNotificationEmailAddressCompletedEventHandler(ByVal sender As Object, ByVal e As UpdateAffiliateNotificationEmailAddressCompletedEventArgs)
+    
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
     <System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Diagnostics.DebuggerStepThroughAttribute()>  _
@@ -461,6 +509,10 @@ Namespace ElnoVexWebService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub UpdateQUALERAOptionsCompletedEventHandler(ByVal sender As Object, ByVal e As UpdateQUALERAOptionsCompletedEventArgs)
+    
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
     <System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Diagnostics.DebuggerStepThroughAttribute()>  _
@@ -488,6 +540,10 @@ Namespace ElnoVexWebService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub GetAuctionListCompletedEventHandler(ByVal sender As Object, ByVal e As GetAuctionListCompletedEventArgs)
     
     ''' <summary>
     ''' Three slots: flag, auction list XML at 1, error text at 2.
@@ -531,6 +587,10 @@ Namespace ElnoVexWebService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub DeleteAllAuctionDataCompletedEventHandler(ByVal sender As Object, ByVal e As DeleteAllAuctionDataCompletedEventArgs)
+    
     ''' <summary>
     ''' Three slots. The auction number at 1 is the ByRef argument as the service left it.
     ''' </summary>
@@ -571,6 +631,10 @@ Namespace ElnoVexWebService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub DeleteAllItemPhotosCompletedEventHandler(ByVal sender As Object, ByVal e As DeleteAllItemPhotosCompletedEventArgs)
+    
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
     <System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Diagnostics.DebuggerStepThroughAttribute()>  _
@@ -598,6 +662,10 @@ Namespace ElnoVexWebService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub CheckForAbsenteeBidsCompletedEventHandler(ByVal sender As Object, ByVal e As CheckForAbsenteeBidsCompletedEventArgs)
     
     ''' <summary>
     ''' Two Booleans that mean different things. Slot 0 says whether the call worked, and slot 1
@@ -640,6 +708,10 @@ Namespace ElnoVexWebService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub GetAbsenteeBidsCompletedEventHandler(ByVal sender As Object, ByVal e As GetAbsenteeBidsCompletedEventArgs)
+    
     ''' <summary>
     ''' Three slots, with the bid XML at 1.
     ''' </summary>
@@ -678,6 +750,10 @@ Namespace ElnoVexWebService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub AcknowledgeAbsenteeBidReceiptCompletedEventHandler(ByVal sender As Object, ByVal e As AcknowledgeAbsenteeBidReceiptCompletedEventArgs)
+    
     ''' <summary>
     ''' Same layout as GetAbsenteeBids: the XML at 1 is the ByRef argument as the service left it.
     ''' </summary>
@@ -715,6 +791,10 @@ Namespace ElnoVexWebService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub SendAbsenteeBidAcceptRejectEmailCompletedEventHandler(ByVal sender As Object, ByVal e As SendAbsenteeBidAcceptRejectEmailCompletedEventArgs)
     
     ''' <summary>
     ''' Four slots: flag at 0, email address at 1, message text at 2, error text at 3.
@@ -760,6 +840,10 @@ Namespace ElnoVexWebService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub CreateNewQUALERAAffiliateCompletedEventHandler(ByVal sender As Object, ByVal e As CreateNewQUALERAAffiliateCompletedEventArgs)
     
     ''' <summary>
     ''' Five slots in order: flag, affiliate ID, password, full domain, error text (indexes 0 to 4).
@@ -813,6 +897,10 @@ Namespace ElnoVexWebService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub UpdateQUALERAAffiliateXChargeInformationCompletedEventHandler(ByVal sender As Object, ByVal e As UpdateQUALERAAffiliateXChargeInformationCompletedEventArgs)
     
     ''' <summary>
     ''' Six slots: flag at 0, then the four XWEB strings at 1 to 4 in the order TERMINALID, XWEBID,
@@ -874,6 +962,10 @@ Namespace ElnoVexWebService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub GetTimedAuctionItemStatusCompletedEventHandler(ByVal sender As Object, ByVal e As GetTimedAuctionItemStatusCompletedEventArgs)
+    
     ''' <summary>
     ''' Three slots, with the bid history XML at 1.
     ''' </summary>
@@ -911,6 +1003,10 @@ Namespace ElnoVexWebService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub GetTimedAuctionItemsForAffiliateCompletedEventHandler(ByVal sender As Object, ByVal e As GetTimedAuctionItemsForAffiliateCompletedEventArgs)
     
     ''' <summary>
     ''' Four slots. The selection parameters XML at 1 comes back through its ByRef parameter, and
@@ -961,6 +1057,10 @@ Namespace ElnoVexWebService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub GetMemberDataCompletedEventHandler(ByVal sender As Object, ByVal e As GetMemberDataCompletedEventArgs)
     
     ''' <summary>
     ''' Three slots: flag, member data XML at 1, error text at 2.

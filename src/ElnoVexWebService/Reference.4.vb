@@ -8,6 +8,10 @@ Imports System.Xml.Serialization
 
 Namespace ElnoVexWebService
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub GetPendingEmailNotificationsCompletedEventHandler(ByVal sender As Object, ByVal e As GetPendingEmailNotificationsCompletedEventArgs)
+    
     ''' <summary>
     ''' Result data for an asynchronous call about pending email notifications. Every getter first
     ''' checks how the call ended, so read them only inside the completion handler once Error is
@@ -61,6 +65,10 @@ Namespace ElnoVexWebService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub DeletePendingEmailNotificationCompletedEventHandler(ByVal sender As Object, ByVal e As DeletePendingEmailNotificationCompletedEventArgs)
+    
     ''' <summary>
     ''' Result data for deleting one pending email notification. It also returns the ID that was
     ''' sent.
@@ -102,6 +110,10 @@ Namespace ElnoVexWebService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub GetTotalSalesForEventCompletedEventHandler(ByVal sender As Object, ByVal e As GetTotalSalesForEventCompletedEventArgs)
+    
     ''' <summary>
     ''' Result data for a sales-total request. The total is at index 1 and the error text at index
     ''' 2.
@@ -142,6 +154,10 @@ Namespace ElnoVexWebService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub GetBidsPendingSellerApprovalCompletedEventHandler(ByVal sender As Object, ByVal e As GetBidsPendingSellerApprovalCompletedEventArgs)
+    
     ''' <summary>
     ''' Result data for bids waiting on seller approval. The list comes back as one XML string at
     ''' index 1.
@@ -181,6 +197,10 @@ Namespace ElnoVexWebService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub MarkItemAsAwaitingSellerApprovalCompletedEventHandler(ByVal sender As Object, ByVal e As MarkItemAsAwaitingSellerApprovalCompletedEventArgs)
+    
     ''' <summary>
     ''' Result data for marking an item as awaiting seller approval. Index 1 holds the item ID.
     ''' </summary>
@@ -218,6 +238,10 @@ Namespace ElnoVexWebService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub GetQUALERATimedAuctionInvItemUniqueIDCompletedEventHandler(ByVal sender As Object, ByVal e As GetQUALERATimedAuctionInvItemUniqueIDCompletedEventArgs)
     
     ''' <summary>
     ''' Result data for looking up the timed-auction inventory item ID. Index 1 holds the ID.
@@ -257,6 +281,10 @@ Namespace ElnoVexWebService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub SetBidStatusToInvoicedByClientCompletedEventHandler(ByVal sender As Object, ByVal e As SetBidStatusToInvoicedByClientCompletedEventArgs)
+    
     ''' <summary>
     ''' This result has only two slots, so the error text is at index 1, not 2.
     ''' </summary>
@@ -289,6 +317,10 @@ Namespace ElnoVexWebService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub GetAffiliateListCompletedEventHandler(ByVal sender As Object, ByVal e As GetAffiliateListCompletedEventArgs)
     
     ''' <summary>
     ''' Result data for the affiliate list. The error text is at index 2.
@@ -328,6 +360,10 @@ Namespace ElnoVexWebService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub RegisterAffiliateSubDomainCompletedEventHandler(ByVal sender As Object, ByVal e As RegisterAffiliateSubDomainCompletedEventArgs)
+    
     ''' <summary>
     ''' This result has two slots. The error text is at index 1.
     ''' </summary>
@@ -358,6 +394,10 @@ Namespace ElnoVexWebService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub AddEditElnoVexSiteLoginCompletedEventHandler(ByVal sender As Object, ByVal e As AddEditElnoVexSiteLoginCompletedEventArgs)
     
     ''' <summary>
     ''' Result data for adding or editing a site login. It has two slots, and the error text is at

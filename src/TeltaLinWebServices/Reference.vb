@@ -344,6 +344,10 @@ Namespace TeltaLinWebServices
         End Function
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub HelloWorldCompletedEventHandler(ByVal sender As Object, ByVal e As HelloWorldCompletedEventArgs)
+    
     ''' <summary>
     ''' Typed result for the async call. It holds the raw reply array and unpacks it by index.
     ''' </summary>
@@ -374,6 +378,10 @@ Namespace TeltaLinWebServices
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub CheckForBlacklistedCustomerCompletedEventHandler(ByVal sender As Object, ByVal e As CheckForBlacklistedCustomerCompletedEventArgs)
+    
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -394,6 +402,10 @@ Namespace TeltaLinWebServices
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub DecodeVINCompletedEventHandler(ByVal sender As Object, ByVal e As DecodeVINCompletedEventArgs)
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -433,6 +445,10 @@ Namespace TeltaLinWebServices
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub GetVinDecodeRecordsCompletedEventHandler(ByVal sender As Object, ByVal e As GetVinDecodeRecordsCompletedEventArgs)
+    
     ''' <summary>
     ''' Same layout as the blocking call: flag at 0, data at 1, error text at 2.
     ''' </summary>
@@ -467,6 +483,123 @@ Namespace TeltaLinWebServices
             Get
                 Me.RaiseExceptionIfNecessary
                 Return CType(Me.results(2),String)
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub GetDecodeBalanceCompletedEventHandler(ByVal sender As Object, ByVal e As GetDecodeBalanceCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class GetDecodeBalanceCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+        
+        Public ReadOnly Property lReturningBalance() As Long
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(1),Long)
+            End Get
+        End Property
+        
+        Public ReadOnly Property szErrorDescription() As String
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(2),String)
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub PostVinDecodePurchaseToCustomerRecordCompletedEventHandler(ByVal sender As Object, ByVal e As PostVinDecodePurchaseToCustomerRecordCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class PostVinDecodePurchaseToCustomerRecordCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+        
+        Public ReadOnly Property szErrorDescription() As String
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(1),String)
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub GetVinDecodeStatisticsCompletedEventHandler(ByVal sender As Object, ByVal e As GetVinDecodeStatisticsCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class GetVinDecodeStatisticsCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+        
+        Public ReadOnly Property szProviderStatusData() As String
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(1),String)
+            End Get
+        End Property
+        
+        Public ReadOnly Property lCustomerAvailableDecodes() As Long
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(2),Long)
+            End Get
+        End Property
+        
+        Public ReadOnly Property szErrorDescription() As String
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(3),String)
             End Get
         End Property
     End Class
