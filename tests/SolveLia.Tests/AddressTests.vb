@@ -1,5 +1,3 @@
-Imports SolveLia.ElnoVexWebService
-
 Public Class AddressTests
 
     <Fact>

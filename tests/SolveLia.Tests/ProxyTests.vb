@@ -1,7 +1,3 @@
-Imports System.ComponentModel
-Imports SolveLia.ElnoVexWebService
-Imports SolveLia.TeltaLinWebServices
-
 <Collection("StandIn")>
 Public Class ProxyTests
 
