@@ -345,10 +345,10 @@ Namespace ElnoVexWebService
             End Get
         End Property
         
-        Public ReadOnly Property szAffiliateXML() As Long
+        Public ReadOnly Property szAffiliateXML() As String
             Get
                 Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(1),Long)
+                Return CType(Me.results(1),String)
             End Get
         End Property
         

@@ -288,28 +288,26 @@ Namespace ElnoVexWebService
         
         '''<remarks/>
         <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GetAffiliateList", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-        Public Function GetAffiliateList(ByRef szAffiliateXML As Long, ByRef szReturningErrorMessages As String) As Boolean
-            ' szAffiliateXML is declared Long and is sent and replaced as a Long, so the list
-            ' comes back as a number, not as text.
+        Public Function GetAffiliateList(ByRef szAffiliateXML As String, ByRef szReturningErrorMessages As String) As Boolean
             Dim results() As Object = Me.Invoke("GetAffiliateList", New Object() {szAffiliateXML, szReturningErrorMessages})
             ' Both ByRef parameters are replaced from results(1) and results(2) even when the
             ' Boolean result is False.
-            szAffiliateXML = CType(results(1),Long)
+            szAffiliateXML = CType(results(1),String)
             szReturningErrorMessages = CType(results(2),String)
             Return CType(results(0),Boolean)
         End Function
         
         '''<remarks/>
-        Public Overloads Sub GetAffiliateListAsync(ByVal szAffiliateXML As Long, ByVal szReturningErrorMessages As String)
+        Public Overloads Sub GetAffiliateListAsync(ByVal szAffiliateXML As String, ByVal szReturningErrorMessages As String)
             Me.GetAffiliateListAsync(szAffiliateXML, szReturningErrorMessages, Nothing)
         End Sub
         
         '''<remarks/>
-        Public Overloads Sub GetAffiliateListAsync(ByVal szAffiliateXML As Long, ByVal szReturningErrorMessages As String, ByVal userState As Object)
+        Public Overloads Sub GetAffiliateListAsync(ByVal szAffiliateXML As String, ByVal szReturningErrorMessages As String, ByVal userState As Object)
             If (Me.GetAffiliateListOperationCompleted Is Nothing) Then
                 Me.GetAffiliateListOperationCompleted = AddressOf Me.OnGetAffiliateListOperationCompleted
             End If
-            ' The Long passed as szAffiliateXML is sent as it is, the same as in the synchronous
+            ' The text passed as szAffiliateXML is sent as it is, the same as in the synchronous
             ' call.
             Me.InvokeAsync("GetAffiliateList", New Object() {szAffiliateXML, szReturningErrorMessages}, Me.GetAffiliateListOperationCompleted, userState)
         End Sub

@@ -14,6 +14,15 @@ Public Class ProxyTests
     <Fact>
     Public Sub AuctionServiceAsyncCallsRaiseCompletedWithWhatTheBlockingCallsReturn()
         AsyncCallsRaiseWhatBlockingCallsReturn(New ZentaLio)
+
+        ' The affiliate list is XML text, and comes back as text.
+        Dim proxy As New ZentaLio
+        Dim completion As New Completion
+        AddHandler proxy.GetAffiliateListCompleted, AddressOf completion.Record
+        Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
+        proxy.GetAffiliateListAsync("<Affiliates><Affiliate ID=""AFF100"" /></Affiliates>", "")
+        Assert.True(completion.Done.WaitOne(TimeSpan.FromSeconds(30)))
+        Assert.Equal("<Affiliates><Affiliate ID=""AFF100"" /></Affiliates>", CType(completion.Args, GetAffiliateListCompletedEventArgs).szAffiliateXML)
     End Sub
 
     <Fact>
